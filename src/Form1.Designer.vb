@@ -264,7 +264,6 @@ Partial Class Form1
         'label_letter
         '
         Me.label_letter.AutoSize = True
-        Me.label_letter.Enabled = False
         Me.label_letter.ForeColor = System.Drawing.Color.Blue
         Me.label_letter.Location = New System.Drawing.Point(120, 50)
         Me.label_letter.Name = "label_letter"
@@ -287,7 +286,6 @@ Partial Class Form1
         'numericUpDown2
         '
         Me.numericUpDown2.AccessibleDescription = ""
-        Me.numericUpDown2.Enabled = False
         Me.numericUpDown2.Location = New System.Drawing.Point(69, 47)
         Me.numericUpDown2.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         Me.numericUpDown2.Name = "numericUpDown2"

@@ -5,7 +5,7 @@ Public Class Form1
 
     Public Const iBufferLength = 1024 * 1000 'configures the size of the buffer
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click, ExitToolStripMenuItem.Click
         End
     End Sub
 
@@ -192,7 +192,7 @@ Public Class Form1
         label_NumOfFiles.Text = DataGridView1.Rows.Count.ToString
     End Sub
 
-    Private Sub dataGridView1_RowsRemoved(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs)
+    Private Sub dataGridView1_RowsRemoved(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved
         updateStatusLine()
     End Sub
 
@@ -201,11 +201,11 @@ Public Class Form1
         updateStatusLine()
     End Sub
 
-    Private Sub numericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub numericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numericUpDown2.ValueChanged
         label_letter.Text = (Convert.ToChar(Convert.ToInt32(numericUpDown2.Value))).ToString
     End Sub
 
-    Private Sub radioButton_ASCII_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub radioButton_ASCII_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioButton_ASCII.CheckedChanged
 
         numericUpDown2.Enabled = radioButton_ASCII.Checked
         label_letter.Enabled = radioButton_ASCII.Checked
