@@ -155,6 +155,7 @@ Public Class Form1
             Do
 
                 Dim newrand = New Random
+                datafilename = ""
                 Dim myFile As String = System.IO.Path.GetFileName(filename)
                 Dim myPath As String = System.IO.Path.GetDirectoryName(filename)
 
