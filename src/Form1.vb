@@ -12,28 +12,28 @@ Public Class Form1
     Private Sub button_SelectFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button_SelectFiles.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            Me.insertSelectedFilesIntoArray()
+            Me.insertSelectedFilesIntoGrid()
 
         End If
     End Sub
 
-    Private Sub insertSelectedFilesIntoArray()
+    Private Sub insertSelectedFilesIntoGrid()
 
-        Dim isAlreadyInArray = False
+        Dim isAlreadyInGrid = False
         For i As Integer = 0 To OpenFileDialog1.FileNames.Length - 1
             ' Each selected file starts as not listed. Names are compared as exact strings against
             ' column 0.
-            isAlreadyInArray = False 'must be reset
+            isAlreadyInGrid = False 'must be reset
             Dim filename = OpenFileDialog1.FileNames(i)
 
             For j = 0 To DataGridView1.Rows.Count - 1
                 If filename = CStr(DataGridView1.Rows(j).Cells(0).Value) Then
-                    isAlreadyInArray = True
+                    isAlreadyInGrid = True
                     Exit For
                 End If
             Next
 
-            If isAlreadyInArray Then
+            If isAlreadyInGrid Then
                 'do nothing
 
             Else
@@ -234,7 +234,7 @@ Public Class Form1
     Private Sub SelectFilesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectFilesToolStripMenuItem.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            Me.insertSelectedFilesIntoArray()
+            Me.insertSelectedFilesIntoGrid()
 
         End If
     End Sub
@@ -266,7 +266,7 @@ Public Class Form1
     Private Sub SelectFilesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectFilesToolStripMenuItem1.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            Me.insertSelectedFilesIntoArray()
+            Me.insertSelectedFilesIntoGrid()
 
         End If
     End Sub

@@ -35,8 +35,8 @@ Public Class FormTests
         Using form As New Form1()
             Dim names = {Path.Combine(Path.GetTempPath(), "one.txt"), Path.Combine(Path.GetTempPath(), "two.txt")}
             GetType(FileDialog).GetField("fileNames", Hidden).SetValue(Part(form, "OpenFileDialog1"), names)
-            Run(form, "insertSelectedFilesIntoArray")
-            Run(form, "insertSelectedFilesIntoArray")
+            Run(form, "insertSelectedFilesIntoGrid")
+            Run(form, "insertSelectedFilesIntoGrid")
             Dim grid As DataGridView = Part(form, "DataGridView1")
             Assert.Equal(names, grid.Rows.Cast(Of DataGridViewRow).Select(Function(row) CStr(row.Cells(0).Value)))
             Assert.Equal("2", Count(form))
