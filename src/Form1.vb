@@ -126,9 +126,8 @@ Public Class Form1
                 Else
                     'ASCII
                     For i As Integer = 0 To nRead - 1
-                        ' numericUpDown2 runs from 0 to 255, so the character always fits in one
-                        ' byte.
-                        pbyBuff(i) = Convert.ToByte(Convert.ToChar(Convert.ToInt32(numericUpDown2.Value)))
+                        ' numericUpDown2 runs from 0 to 255, so the code always fits in one byte.
+                        pbyBuff(i) = Convert.ToByte(numericUpDown2.Value)
                     Next
 
                 End If
